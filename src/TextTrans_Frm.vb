@@ -37,6 +37,13 @@ Public Class TextTrans_Frm
     End Sub
 
     ''' <summary>
+    ''' Stores the press point, negated, so the strip keeps the grab point under the cursor.
+    ''' </summary>
+    Private Sub TextTrans_Frm_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        mouseOffset = New Point(-e.X, -e.Y)
+    End Sub
+
+    ''' <summary>
     ''' While the left button is held, the strip follows the cursor, shifted by mouseOffset.
     ''' </summary>
     Private Sub TextTrans_Frm_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseMove
