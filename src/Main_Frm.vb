@@ -344,6 +344,7 @@ Public Class Main_Frm
             ' The counter only grows and is never decreased when a note window closes.
             m_ChildFormNumber = m_ChildFormNumber + 1
             TextTrans_Frm.Text = "Annotations: " & m_ChildFormNumber
+            noteWin.Text = TextTrans_Frm.Text
             noteWin.Show()
             noteWin.Left = Me.Left
             ' The note window opens 40 pixels above the main window, aligned on its left edge.
@@ -402,8 +403,8 @@ Public Class Main_Frm
         Try
             Dim DirListReg As Microsoft.Win32.RegistryKey
             DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
-            DirListReg.SetValue("SizeFormWidth", Me.Width, RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto
-            DirListReg.SetValue("SizeFormHeight", Me.Height, RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto ( Hauteur )
+            DirListReg.SetValue("SizeFormWidth", CStr(Me.Width), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto
+            DirListReg.SetValue("SizeFormHeight", CStr(Me.Height), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto ( Hauteur )
             ' The annotation size is saved with the window size and restored by ConfigSoft into
             ' ValSizeOPT_Mnu.
             DirListReg.SetValue("SizeFormWidthOPT", ValSizeOPT_Mnu.Text, RegistryValueKind.String)
