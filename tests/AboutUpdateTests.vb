@@ -1,0 +1,48 @@
+Imports System.Net
+
+<Collection("ui")>
+Public Class AboutUpdateTests
+
+    <Fact>
+    Sub AboutOpensOffsetFromTheMainWindowAndAClickThereClosesIt()
+        Start()
+        OnUi(Sub()
+                 Main.About_Mnu.PerformClick()
+                 Dim about As About_Frm = Opened(Of About_Frm).Single()
+                 Assert.Equal(New Point(Main.Left + 70, Main.Top + 110), about.Location)
+                 Raise(Main.TextSorti_Txt, "OnClick", EventArgs.Empty)
+             End Sub)
+        Assert.Empty(Opened(Of About_Frm))
+    End Sub
+
+    ''' <summary>The stub serves this file at the address the program names.</summary>
+    Private ReadOnly served As String = Path.Combine(Environment.GetEnvironmentVariable("UPDATE_FILES"), "2013", "updatSpeekToTuto.ini")
+
+    <Fact>
+    Sub MenuCheckPromptsOnlyWhenTheServedNumberDiffers()
+        Start()
+        Assert.Equal({"Aucune mise à jour disponible"}, Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick()))
+        Try
+            File.WriteAllText(served, "3")
+            Dim seen As List(Of String) = Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick())
+            Assert.Equal({"Une mise à jour pour SpeekToTuto est diponible voulez-vous la télécharger ?"}, seen)
+        Finally
+            File.WriteAllText(served, "0")
+        End Try
+        OnUi(Sub() Assert.True(Main.Visible))
+    End Sub
+
+    <Fact>
+    Sub UnreachableServerIsLoggedAndTheProgramGoesOn()
+        Start()
+        Dim proxy As IWebProxy = WebRequest.DefaultWebProxy
+        Try
+            WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:1")
+            Assert.Empty(Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick()))
+        Finally
+            WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.Contains("UpdateVerifClik() -- ", ErrorLog())
+        OnUi(Sub() Assert.True(Main.Visible))
+    End Sub
+End Class
