@@ -52,7 +52,7 @@ Public Class NoteTests
         Start()
         OnUi(Sub() Main.ValSizeOPT_Mnu.Text = "149")
         Dim seen As List(Of String) = Boxes(Sub() Main.AddNote_Mnu.PerformClick())
-        seen.AddRange(Boxes(Sub() Raise(Main.TextSorti_Txt, "OnKeyDown", New KeyEventArgs(Keys.Control Or Keys.F))))
+        seen.AddRange(Boxes(Sub() Press(Keys.Control Or Keys.F)))
         Assert.Equal(2, seen.Count)
         Assert.All(seen, Sub(text) Assert.Contains("La valeur minimale est de 150.", text))
         Assert.Empty(Opened(Of TextTrans_Frm))
