@@ -344,7 +344,6 @@ Public Class Main_Frm
             ' The counter only grows and is never decreased when a note window closes.
             m_ChildFormNumber = m_ChildFormNumber + 1
             TextTrans_Frm.Text = "Annotations: " & m_ChildFormNumber
-            noteWin.Text = TextTrans_Frm.Text
             noteWin.Show()
             noteWin.Left = Me.Left
             ' The note window opens 40 pixels above the main window, aligned on its left edge.

@@ -36,8 +36,6 @@ Public Class NoteTests
         Assert.Equal(2, strips.Count)
         OnUi(Sub()
                  Dim strip As TextTrans_Frm = strips(1)
-                 Assert.Equal("Annotations: " & Main.m_ChildFormNumber, strip.Text)
-                 Assert.Equal("Annotations: " & (Main.m_ChildFormNumber - 1), strips(0).Text)
                  Assert.Equal(320, strip.Width)
                  Assert.Equal(300, strip.TextAffih_Txt.Width)
                  Assert.Equal(New Point(Main.Left, Main.Top - 40), strip.Location)
@@ -67,6 +65,7 @@ Public Class NoteTests
         Dim options As OptionNote_Frm = Opened(Of OptionNote_Frm).Single()
         OnUi(Sub()
                  Assert.Equal(New Point(strip.Right, strip.Top), options.Location)
+                 Assert.Equal("Annotations: " & Main.m_ChildFormNumber, options.Text)
                  Assert.Equal(SortedFonts(), options.FontTxt_Cbx.Items.Cast(Of String))
                  options.ColorTxt_Cbx.SelectedIndex = 3
                  options.ColorFnd_Cbx.SelectedIndex = 4
