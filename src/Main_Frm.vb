@@ -903,10 +903,11 @@ Public Class Main_Frm
             My.Computer.Network.DownloadFile(AdressFihUpdt, FolderTemp & "\" & NameFihUpdtSave)
             Dim lecture As IO.StreamReader
             lecture = New IO.StreamReader(FolderTemp & "\" & NameFihUpdtSave, System.Text.Encoding.Default)
-            ' VerifUpdateWeb is an Integer, so the downloaded text must convert to a number.
-            ' Otherwise the conversion throws and the handler below runs.
-            VerifUpdateWeb = lecture.ReadToEnd
+            Dim VerifUpdtFIH As String = lecture.ReadToEnd
             lecture.Close()
+            ' VerifUpdateWeb is an Integer, so the downloaded text must convert to a number.
+            ' Otherwise the conversion throws and the handler below runs, the reader already closed.
+            VerifUpdateWeb = VerifUpdtFIH
             Dim VerifUpdtKEY As String
             VerifUpdtKEY = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\lorraLia\" & NameSoft, "VerifUpdate", Nothing)
             ' Integer is compared with String numerically. Any difference, higher or lower, counts

@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Net
 
 <Collection("ui")>
@@ -26,6 +27,11 @@ Public Class AboutUpdateTests
             File.WriteAllText(served, "3")
             Dim seen As List(Of String) = Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick())
             Assert.Equal({"Une mise à jour pour SpeekToTuto est diponible voulez-vous la télécharger ?"}, seen)
+            ' A served file that is not a number is logged, at start and from the menu, and the program goes on.
+            File.WriteAllText(served, "abc")
+            Start()
+            OnUi(Sub() Assert.Equal(SortedFonts(), Main.FontSelectCombo_Mnu.Items.Cast(Of String)))
+            Assert.Empty(Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick()))
         Finally
             File.WriteAllText(served, "0")
         End Try
