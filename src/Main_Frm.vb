@@ -932,8 +932,9 @@ Public Class Main_Frm
             My.Computer.Network.DownloadFile(AdressFihUpdt, FolderTemp & "\" & NameFihUpdtSave)
             Dim lecture As IO.StreamReader
             lecture = New IO.StreamReader(FolderTemp & "\" & NameFihUpdtSave, System.Text.Encoding.Default)
-            VerifUpdateWeb = lecture.ReadToEnd
+            Dim VerifUpdtFIH As String = lecture.ReadToEnd
             lecture.Close()
+            VerifUpdateWeb = VerifUpdtFIH
             Dim VerifUpdtKEY As String
             VerifUpdtKEY = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\lorraLia\" & NameSoft, "VerifUpdate", Nothing)
             If VerifUpdateWeb <> VerifUpdtKEY Then
