@@ -643,14 +643,14 @@ Public Class Main_Frm
             If e.Control = True And e.KeyCode = Keys.Up Then
                 ' VB adds the string and the number numerically, for example "10" + 1 gives 11. At
                 ' 0 or below the Font constructor throws, the error is logged, and chgSize keeps
-                ' the lowered value.
+                ' its last valid size.
                 chgSize = chgSize + 1
                 TextSorti_Txt.Font = New Font(FontSelecto, chgSize)
             End If
 
             If e.Control = True And e.KeyCode = Keys.Down Then
+                TextSorti_Txt.Font = New Font(FontSelecto, chgSize - 1)
                 chgSize = chgSize - 1
-                TextSorti_Txt.Font = New Font(FontSelecto, chgSize)
             End If
 
             If e.KeyCode = Keys.F1 Then

@@ -66,6 +66,13 @@ Public Class MainFrmTests
         Press(Keys.Control Or Keys.Up)
         Press(Keys.Control Or Keys.Down)
         OnUi(Sub() Assert.Equal(31.0F, Main.TextSorti_Txt.Font.Size))
+        ' Ctrl+Down stops at 1: the size saved on close, and restored on the next start, is the last valid one.
+        OnUi(Sub() Main.SizeTxtCombo_Mnu.SelectedItem = "8")
+        For n As Integer = 1 To 8
+            Press(Keys.Control Or Keys.Down)
+        Next
+        Start()
+        OnUi(Sub() Assert.Equal(1.0F, Main.TextSorti_Txt.Font.Size))
     End Sub
 
     <Fact>
