@@ -168,10 +168,10 @@ Public Class Main_Frm
     Private Sub SizeTxtCombo_Mnu_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeTxtCombo_Mnu.SelectedIndexChanged
         ' Taille du texte
         Try
-            ' chgSize takes the typed text before the font is built. If that text is not a valid
-            ' size, chgSize keeps it even though the font stays unchanged, and SaveFont stores it.
+            ' The font is built before chgSize takes the text, so a text that is not a valid size
+            ' leaves both unchanged and SaveFont never stores it.
+            TextSorti_Txt.Font = New Font(FontSelecto, SizeTxtCombo_Mnu.Text)
             chgSize = SizeTxtCombo_Mnu.Text
-            TextSorti_Txt.Font = New Font(FontSelecto, chgSize)
         Catch ex As Exception
             NotifERROR = "SizeTxtCombo_Mnu_SelectedIndexChanged -- " & ex.Message
             AlertERROR()
