@@ -29,9 +29,9 @@ Public Class Logo_Frm
     Private Sub picLogo_MouseDown(ByVal sender As Object, _
                                 ByVal e As System.Windows.Forms.MouseEventArgs) _
                                 Handles picLogo.MouseDown
-        ' Stores the press point relative to picLogo, negated, so adding it to the screen cursor
-        ' position keeps the grab point under the cursor.
-        mouseOffset = New Point(-e.X, -e.Y)
+        ' Stores the press point relative to the form (picLogo's place in it added), negated, so
+        ' adding it to the screen cursor position keeps the grab point under the cursor.
+        mouseOffset = New Point(-e.X - picLogo.Left, -e.Y - picLogo.Top)
     End Sub
     Private Sub picLogo_MouseMove(ByVal sender As Object, _
                                 ByVal e As System.Windows.Forms.MouseEventArgs) _
@@ -40,8 +40,8 @@ Public Class Logo_Frm
         ' MouseMove also fires with no button held, so only a left-button drag moves the form.
         If e.Button = Windows.Forms.MouseButtons.Left Then
             mousePos = Control.MousePosition
-            ' With the cursor at screen (500,300) and the press at (30,40), Location becomes
-            ' (470,260).
+            ' With the cursor at screen (500,300) and the press at (30,40) in the form, Location
+            ' becomes (470,260).
             mousePos.Offset(mouseOffset.X, mouseOffset.Y)
             Me.Location = mousePos
         End If

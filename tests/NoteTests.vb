@@ -1,11 +1,12 @@
 <Collection("ui")>
 Public Class NoteTests
 
-    ''' <summary>A left-button press at (30, 40) then a move puts the window at the cursor less that point.</summary>
+    ''' <summary>A left-button press at (30, 40) in the handle then a move puts the window at the cursor less that point in the window.</summary>
     Private Sub Drag(ByVal window As Form, ByVal handle As Control)
         Raise(handle, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 30, 40, 0))
         Raise(handle, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 31, 41, 0))
-        Assert.Equal(Point.Subtract(Control.MousePosition, New Size(30, 40)), window.Location)
+        Dim grab As New Size(If(handle Is window, New Point(30, 40), handle.Location + New Size(30, 40)))
+        Assert.Equal(Point.Subtract(Control.MousePosition, grab), window.Location)
     End Sub
 
     <Fact>
