@@ -46,6 +46,7 @@ Public Class OptionNote_Frm
             cle.SetValue("varchgSizeOPT", Main_Frm.OPTchgSize, Microsoft.Win32.RegistryValueKind.String)
             cle.SetValue("varForColorOPT", Main_Frm.OPTFontColorSelect, Microsoft.Win32.RegistryValueKind.String)
             cle.SetValue("varFondColorOPT", Main_Frm.OPTFondColorSelect, Microsoft.Win32.RegistryValueKind.String)
+            cle.Close()
 
         Catch ex As Exception
             NotifERROR = "SaveFont() -- " & ex.Message
