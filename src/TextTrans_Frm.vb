@@ -3,6 +3,7 @@ Public Class TextTrans_Frm
     'ERROR MESSAGE
     Private NotifERROR As String
     Private mouseOffset As Point
+    Private FontActuelle As String ' police et taille appliquées au texte, pour ne créer la police qu'à un changement
 
     Public Sub New()
         InitializeComponent()
@@ -56,10 +57,14 @@ Public Class TextTrans_Frm
 
     ''' <summary>
     ''' Runs on every tick (default 100 ms, enabled from the start), so font and colour changes in
-    ''' the main window show up without reopening the strip.
+    ''' the main window show up without reopening the strip. A new font is made only when the
+    ''' annotation font or size has changed.
     ''' </summary>
     Private Sub Tim0_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tim0.Tick
-        TextAffih_Txt.Font = New Font(Main_Frm.OPTFontSelecto, CSng(Main_Frm.OPTchgSize))
+        If FontActuelle <> Main_Frm.OPTFontSelecto & " " & Main_Frm.OPTchgSize Then
+            TextAffih_Txt.Font = New Font(Main_Frm.OPTFontSelecto, CSng(Main_Frm.OPTchgSize))
+            FontActuelle = Main_Frm.OPTFontSelecto & " " & Main_Frm.OPTchgSize
+        End If
         ActiveForeColor()
         ActiveFondColor()
     End Sub
