@@ -296,9 +296,8 @@ Public Class Main_Frm
 #Region "Ligne Ajout Note"
     Private Sub AddNote_Mnu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNote_Mnu.Click
         Try
-            ' Non-numeric text throws here, and the error is logged. Because ADDnotation sits
-            ' after the Try, the window still opens; the Ctrl+F shortcut does not open it in that
-            ' case.
+            ' Non-numeric text throws here; the error is logged and, as with the Ctrl+F shortcut,
+            ' no window opens.
             Dim verifINT As Integer = ValSizeOPT_Mnu.Text
             If verifINT < 150 Then
                 MessageBox.Show("La valeur choisi pour la taille de la fenétre d'annotation n'est pas valide! La valeur minimale est de 150.", "SpeekToTuto", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -307,6 +306,7 @@ Public Class Main_Frm
         Catch ex As Exception
             NotifERROR = "AddNote_Mnu_Click -- " & ex.Message
             AlertERROR()
+            Exit Sub
         End Try
         ADDnotation()
     End Sub
