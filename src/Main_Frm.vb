@@ -251,6 +251,7 @@ Public Class Main_Frm
             ' tests them against "". CreateSubKey opens the key if it already exists.
             DirListReg.SetValue("varFontSelecto", FontSelecto, RegistryValueKind.String) ' Sauvegarde Font
             DirListReg.SetValue("varchgSize", chgSize, RegistryValueKind.String) ' Sauvegarde de la Taille
+            DirListReg.Close()
         Catch ex As Exception
             NotifERROR = "SaveFont() -- " & ex.Message
             AlertERROR()
@@ -407,6 +408,7 @@ Public Class Main_Frm
             ' The annotation size is saved with the window size and restored by ConfigSoft into
             ' ValSizeOPT_Mnu.
             DirListReg.SetValue("SizeFormWidthOPT", ValSizeOPT_Mnu.Text, RegistryValueKind.String)
+            DirListReg.Close()
 
         Catch ex As Exception
             NotifERROR = "SaveSizeForm() -- " & ex.Message
@@ -483,6 +485,7 @@ Public Class Main_Frm
             Dim DirListReg As Microsoft.Win32.RegistryKey ' Savg Color font
             DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
             DirListReg.SetValue("varForColor", FontColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur Font
+            DirListReg.Close()
         Catch ex As Exception
             NotifERROR = "SaveForeColor() -- " & ex.Message
             AlertERROR()
@@ -556,6 +559,7 @@ Public Class Main_Frm
             Dim DirListReg As Microsoft.Win32.RegistryKey
             DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
             DirListReg.SetValue("varFondColor", FondColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur du Fond
+            DirListReg.Close()
 
         Catch ex As Exception
             NotifERROR = "SaveFondColor() -- " & ex.Message
