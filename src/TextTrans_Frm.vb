@@ -61,9 +61,10 @@ Public Class TextTrans_Frm
     ''' annotation font or size has changed.
     ''' </summary>
     Private Sub Tim0_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tim0.Tick
-        If FontActuelle <> Main_Frm.OPTFontSelecto & " " & Main_Frm.OPTchgSize Then
+        Dim FontVoulue As String = Main_Frm.OPTFontSelecto & " " & Main_Frm.OPTchgSize
+        If FontActuelle <> FontVoulue Then
             TextAffih_Txt.Font = New Font(Main_Frm.OPTFontSelecto, CSng(Main_Frm.OPTchgSize))
-            FontActuelle = Main_Frm.OPTFontSelecto & " " & Main_Frm.OPTchgSize
+            FontActuelle = FontVoulue
         End If
         ActiveForeColor()
         ActiveFondColor()
