@@ -245,13 +245,13 @@ Public Class Main_Frm
 #Region "Ligne Save Font"
     Private Sub SaveFont()
         Try
-            Dim DirListReg As Microsoft.Win32.RegistryKey
-            DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
+            Dim cle As Microsoft.Win32.RegistryKey
+            cle = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
             ' Every value is stored as a String, matching ConfigSoft, which reads strings and
             ' tests them against "". CreateSubKey opens the key if it already exists.
-            DirListReg.SetValue("varFontSelecto", FontSelecto, RegistryValueKind.String) ' Sauvegarde Font
-            DirListReg.SetValue("varchgSize", chgSize, RegistryValueKind.String) ' Sauvegarde de la Taille
-            DirListReg.Close()
+            cle.SetValue("varFontSelecto", FontSelecto, RegistryValueKind.String) ' Sauvegarde Font
+            cle.SetValue("varchgSize", chgSize, RegistryValueKind.String) ' Sauvegarde de la Taille
+            cle.Close()
         Catch ex As Exception
             NotifERROR = "SaveFont() -- " & ex.Message
             AlertERROR()
@@ -401,14 +401,14 @@ Public Class Main_Frm
 
     Private Sub SaveSizeForm()
         Try
-            Dim DirListReg As Microsoft.Win32.RegistryKey
-            DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
-            DirListReg.SetValue("SizeFormWidth", CStr(Me.Width), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto
-            DirListReg.SetValue("SizeFormHeight", CStr(Me.Height), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto ( Hauteur )
+            Dim cle As Microsoft.Win32.RegistryKey
+            cle = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
+            cle.SetValue("SizeFormWidth", CStr(Me.Width), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto
+            cle.SetValue("SizeFormHeight", CStr(Me.Height), RegistryValueKind.String) ' Sauvegarde la taille du formulaire SpeekToTuto ( Hauteur )
             ' The annotation size is saved with the window size and restored by ConfigSoft into
             ' ValSizeOPT_Mnu.
-            DirListReg.SetValue("SizeFormWidthOPT", ValSizeOPT_Mnu.Text, RegistryValueKind.String)
-            DirListReg.Close()
+            cle.SetValue("SizeFormWidthOPT", ValSizeOPT_Mnu.Text, RegistryValueKind.String)
+            cle.Close()
 
         Catch ex As Exception
             NotifERROR = "SaveSizeForm() -- " & ex.Message
@@ -482,10 +482,10 @@ Public Class Main_Frm
     End Sub
     Private Sub SaveForeColor()
         Try
-            Dim DirListReg As Microsoft.Win32.RegistryKey ' Savg Color font
-            DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
-            DirListReg.SetValue("varForColor", FontColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur Font
-            DirListReg.Close()
+            Dim cle As Microsoft.Win32.RegistryKey ' Savg Color font
+            cle = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
+            cle.SetValue("varForColor", FontColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur Font
+            cle.Close()
         Catch ex As Exception
             NotifERROR = "SaveForeColor() -- " & ex.Message
             AlertERROR()
@@ -556,10 +556,10 @@ Public Class Main_Frm
 
     Private Sub SaveFondColor()
         Try
-            Dim DirListReg As Microsoft.Win32.RegistryKey
-            DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
-            DirListReg.SetValue("varFondColor", FondColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur du Fond
-            DirListReg.Close()
+            Dim cle As Microsoft.Win32.RegistryKey
+            cle = Registry.CurrentUser.CreateSubKey("Software\lorraLia\SpeekToTuto")
+            cle.SetValue("varFondColor", FondColorSelect, RegistryValueKind.String) ' Sauvegarde de la couleur du Fond
+            cle.Close()
 
         Catch ex As Exception
             NotifERROR = "SaveFondColor() -- " & ex.Message
@@ -887,9 +887,9 @@ Public Class Main_Frm
 #Region "Ligne Update"
     Private Sub CreaUpdate()
         Try
-            Dim DirListReg As Microsoft.Win32.RegistryKey
-            DirListReg = Registry.CurrentUser.CreateSubKey("Software\lorraLia\" & NameSoft)
-            DirListReg.SetValue("VerifUpdate", VersionUpdt, RegistryValueKind.String)
+            Dim cle As Microsoft.Win32.RegistryKey
+            cle = Registry.CurrentUser.CreateSubKey("Software\lorraLia\" & NameSoft)
+            cle.SetValue("VerifUpdate", VersionUpdt, RegistryValueKind.String)
         Catch ex As Exception
             NotifERROR = "CreaUpdate -- " & ex.Message
             AlertERROR()
