@@ -8,8 +8,7 @@ Public Class AboutUpdateTests
         Start()
         OnUi(Sub()
                  Main.About_Mnu.PerformClick()
-                 Dim about As About_Frm = Opened(Of About_Frm).Single()
-                 Assert.Equal(New Point(Main.Left + 70, Main.Top + 110), about.Location)
+                 Assert.Equal(New Point(Main.Left + 70, Main.Top + 110), Opened(Of About_Frm).Single().Location)
                  Raise(Main.TextSorti_Txt, "OnClick", EventArgs.Empty)
              End Sub)
         Assert.Empty(Opened(Of About_Frm))
@@ -24,8 +23,7 @@ Public Class AboutUpdateTests
         Assert.Equal({"Aucune mise à jour disponible"}, Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick()))
         Try
             File.WriteAllText(served, "3")
-            Dim seen As List(Of String) = Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick())
-            Assert.Equal({"Une mise à jour pour SpeekToTuto est diponible voulez-vous la télécharger ?"}, seen)
+            Assert.Equal({"Une mise à jour pour SpeekToTuto est diponible voulez-vous la télécharger ?"}, Boxes(Sub() Main.VerifUpdate_Mnu.PerformClick()))
             ' A served file that is not a number is logged, at start and from the menu, and the program goes on.
             File.WriteAllText(served, "abc")
             Start()
